@@ -37,8 +37,8 @@ Public Class Form1
         If IsNumeric(TxtHrsWorked.Text) And IsNumeric(payPerHrS) Then
             ' Hours are stored as a whole number, so a fractional entry is rounded first; 40.5
             ' becomes 40.
-            hoursWorked = Convert.ToDecimal(TxtHrsWorked.Text)
-            pay = Convert.ToDecimal(payPerHrS)
+            hoursWorked = CDec(TxtHrsWorked.Text)
+            pay = CDec(payPerHrS)
             If hoursWorked >= 5 And hoursWorked <= 60 And pay >= 8 And pay <= 40 Then
                 If RdbSingRate.Checked = True Then
                     rateTax = singRate

@@ -68,6 +68,7 @@ Public Class Form1Tests
     <InlineData("50", "10", False, "$550.00", "18.00 %", "$451.00")>
     <InlineData("20", "12.5", True, "$250.00", "15.00 %", "$212.50")>
     <InlineData("40.5", "10", False, "$400.00", "18.00 %", "$328.00")>
+    <InlineData("40", "$10", False, "$400.00", "18.00 %", "$328.00")>
     Public Sub CalculateShowsGrossTaxRateAndNet(hours As String, pay As String, family As Boolean, gross As String, rate As String, net As String)
         Using f = Shown()
             f.RbFamRate.Checked = family
